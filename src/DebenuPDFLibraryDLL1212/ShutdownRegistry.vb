@@ -4,7 +4,7 @@ Partial Friend Class ShutdownRegistry
     ''' <summary>
     ''' Instance IDs, kept in the order they were registered.
     ''' </summary>
-    Private shutDownList As List(Of Integer)
+    Private shutDownList As New List(Of Integer)
 
     Public Sub RegisterForShutdown(ByVal instanceID As Integer)
         ' There is no duplicate check, so registering an ID twice stores it twice.
